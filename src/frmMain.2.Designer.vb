@@ -1,0 +1,64 @@
+Partial Class frmMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents grpServoControl As System.Windows.Forms.GroupBox
+    Friend WithEvents lblServoSelect As dragonGL.dragonGL
+    Friend WithEvents lblServoAccelerationMax As dragonGL.dragonGL
+    Friend WithEvents lblServoDutyCycleMax As dragonGL.dragonGL
+    Friend WithEvents lblServoAccelerationMin As dragonGL.dragonGL
+    Friend WithEvents lblServoDutyCycleMin As dragonGL.dragonGL
+    Friend WithEvents grpServoSelect As System.Windows.Forms.GroupBox
+    Friend WithEvents rboServo1 As System.Windows.Forms.RadioButton
+    Friend WithEvents rboServo2 As System.Windows.Forms.RadioButton
+    Friend WithEvents rboServo0 As System.Windows.Forms.RadioButton
+    Friend WithEvents rboServo3 As System.Windows.Forms.RadioButton
+    Friend WithEvents rboServo4 As System.Windows.Forms.RadioButton
+    Friend WithEvents rboServo5 As System.Windows.Forms.RadioButton
+    Friend WithEvents txtServoAccelerationMin As System.Windows.Forms.TextBox
+    Friend WithEvents txtServoDutyCycleMin As System.Windows.Forms.TextBox
+    Friend WithEvents txtServoAccelerationMax As System.Windows.Forms.TextBox
+    Friend WithEvents txtServoDutyCycleMax As System.Windows.Forms.TextBox
+    Friend WithEvents lblServoDutyCycle As dragonGL.dragonGL
+    Friend WithEvents hsbServoDutyCycle As dragonHSB.dragonHSB
+    Friend WithEvents txtServoDutyCycle As System.Windows.Forms.TextBox
+    Friend WithEvents hsbServoAcceleration As dragonHSB.dragonHSB
+    Friend WithEvents txtServoAcceleration As System.Windows.Forms.TextBox
+    Friend WithEvents lblServoAcceleration As dragonGL.dragonGL
+    Friend WithEvents btnServoPosition6 As dragonGB.dragonGB
+    Friend WithEvents btnServoPosition7 As dragonGB.dragonGB
+    Friend WithEvents btnServoPosition5 As dragonGB.dragonGB
+    Friend WithEvents btnServoPosition4 As dragonGB.dragonGB
+    Friend WithEvents btnServoPosition2 As dragonGB.dragonGB
+    Friend WithEvents btnServoPosition3 As dragonGB.dragonGB
+    Friend WithEvents btnServoPosition1 As dragonGB.dragonGB
+    Friend WithEvents btnServoPosition0 As dragonGB.dragonGB
+    Friend WithEvents lblAcceleration As dragonGL.dragonGL
+    Friend WithEvents lblServoPosition7 As dragonGL.dragonGL
+    Friend WithEvents lblServoPosition6 As dragonGL.dragonGL
+    Friend WithEvents lblServoPosition5 As dragonGL.dragonGL
+    Friend WithEvents lblServoPosition4 As dragonGL.dragonGL
+    Friend WithEvents lblServoPosition3 As dragonGL.dragonGL
+    Friend WithEvents lblServoPosition2 As dragonGL.dragonGL
+    Friend WithEvents lblServoPosition1 As dragonGL.dragonGL
+    Friend WithEvents lblServoPosition0 As dragonGL.dragonGL
+    Friend WithEvents txtServo5Acceleration As System.Windows.Forms.TextBox
+    Friend WithEvents txtServo4Acceleration As System.Windows.Forms.TextBox
+    Friend WithEvents txtServo5DutyCycle7 As System.Windows.Forms.TextBox
+    Friend WithEvents txtServo4DutyCycle7 As System.Windows.Forms.TextBox
+    Friend WithEvents txtServo5DutyCycle6 As System.Windows.Forms.TextBox
+    Friend WithEvents txtServo4DutyCycle6 As System.Windows.Forms.TextBox
+    Friend WithEvents txtServo5DutyCycle5 As System.Windows.Forms.TextBox
+    Friend WithEvents txtServo4DutyCycle5 As System.Windows.Forms.TextBox
+    Friend WithEvents txtServo5DutyCycle4 As System.Windows.Forms.TextBox
+    Friend WithEvents txtServo4DutyCycle4 As System.Windows.Forms.TextBox
+    Friend WithEvents txtServo3DutyCycle7 As System.Windows.Forms.TextBox
+    Friend WithEvents txtServo2DutyCycle7 As System.Windows.Forms.TextBox
+    Friend WithEvents txtServo1DutyCycle7 As System.Windows.Forms.TextBox
+    Friend WithEvents txtServo0DutyCycle7 As System.Windows.Forms.TextBox
+    Friend WithEvents txtServo3DutyCycle6 As System.Windows.Forms.TextBox
+    Friend WithEvents txtServo2DutyCycle6 As System.Windows.Forms.TextBox
+    Friend WithEvents txtServo1DutyCycle6 As System.Windows.Forms.TextBox
+    Friend WithEvents txtServo0DutyCycle6 As System.Windows.Forms.TextBox
+    Friend WithEvents txtServo3DutyCycle5 As System.Windows.Forms.TextBox
+
+End Class
