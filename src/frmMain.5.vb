@@ -245,7 +245,7 @@ Partial Public Class frmMain
 
       Dim myAssemblyInfo As AssemblyInfo
 
-      myAssemblyInfo = New AssemblyInfo
+      myAssemblyInfo = New AssemblyInfo(System.Reflection.Assembly.GetExecutingAssembly())
       Me.Text = myAssemblyInfo.Title
 
       ' This raises SelectedIndexChanged while blnReady is still False.

@@ -1,4 +1,3 @@
-Imports ISIS_Control.clsIS
 Partial Public Class frmMain
     Inherits System.Windows.Forms.Form
 
@@ -25,16 +24,16 @@ Partial Public Class frmMain
                     ' reads whatever FT_Status the previous device call left.
                     Select Case cboConnectionMethod.SelectedIndex
                         Case 0
-                            Open_USB_Device_By_Description(cboConnectionMethod.SelectedItem)
+                            clsIS.Open_USB_Device_By_Description(cboConnectionMethod.SelectedItem)
                         Case 1 To 8
-                            Open_USB_Device_By_Index(cboConnectionMethod.SelectedIndex - 1)
+                            clsIS.Open_USB_Device_By_Index(cboConnectionMethod.SelectedIndex - 1)
                     End Select
                     ' The step line must be added before its result. Mode 1 rewrites the last
                     ' line, which mode 0 has just added and selected.
                     UpdateStatusListBox(0, "Connect")
                     ' Every step reads FT_Status straight after its device call and treats only 0
                     ' as success. No other device call may come between a step and its check.
-                    If FT_Status = 0 Then
+                    If clsIS.FT_Status = 0 Then
                         UpdateStatusListBox(1, "PASS")
                         ' The button switches to Disconnect as soon as the open passes. If the
                         ' reset or a purge fails below, the method exits with the button still on
@@ -49,9 +48,9 @@ Partial Public Class frmMain
                     ' Reset, input purge and output purge run in this order, and each runs only
                     ' after the one before it passed. The first failure exits, leaving its FAIL as
                     ' the last status line and skipping the UI load.
-                    Reset_USB_Device()
+                    clsIS.Reset_USB_Device()
                     UpdateStatusListBox(0, "Reset")
-                    If FT_Status = 0 Then
+                    If clsIS.FT_Status = 0 Then
                         UpdateStatusListBox(1, "PASS")
                     Else
                         UpdateStatusListBox(1, "FAIL")
@@ -59,18 +58,18 @@ Partial Public Class frmMain
                     End If
 
 
-                    Purge_USB_Device_In()
+                    clsIS.Purge_USB_Device_In()
                     UpdateStatusListBox(0, "Input purge")
-                    If FT_Status = 0 Then
+                    If clsIS.FT_Status = 0 Then
                         UpdateStatusListBox(1, "PASS")
                     Else
                         UpdateStatusListBox(1, "FAIL")
                         Exit Function
                     End If
 
-                    Purge_USB_Device_Out()
+                    clsIS.Purge_USB_Device_Out()
                     UpdateStatusListBox(0, "Output purge")
-                    If FT_Status = 0 Then
+                    If clsIS.FT_Status = 0 Then
                         UpdateStatusListBox(1, "PASS")
                     Else
                         UpdateStatusListBox(1, "FAIL")
@@ -84,22 +83,22 @@ Partial Public Class frmMain
                     ' it at 7 until it is set back to 0 below.
                     For i = 0 To 7
                         activeServoMarker = i
-                        Call GetServoPositionDutyCycle(activeServoMarker)
-                        Call GetServoDutyChangeRate(activeServoMarker)
+                        Call clsIS.GetServoPositionDutyCycle(activeServoMarker)
+                        Call clsIS.GetServoDutyChangeRate(activeServoMarker)
                     Next
                     ' Servo numbers 0 to 7 map one to one onto the name boxes. A number outside
                     ' that range would write nothing.
                     For i = 0 To 7
                         activeServoMarker = i
                         Select Case activeServoMarker
-                            Case 0 : txtServo0Name.Text = GetServoName(activeServoMarker)
-                            Case 1 : txtServo1Name.Text = GetServoName(activeServoMarker)
-                            Case 2 : txtServo2Name.Text = GetServoName(activeServoMarker)
-                            Case 3 : txtServo3Name.Text = GetServoName(activeServoMarker)
-                            Case 4 : txtServo4Name.Text = GetServoName(activeServoMarker)
-                            Case 5 : txtServo5Name.Text = GetServoName(activeServoMarker)
-                            Case 6 : txtServo6Name.Text = GetServoName(activeServoMarker)
-                            Case 7 : txtServo7Name.Text = GetServoName(activeServoMarker)
+                            Case 0 : txtServo0Name.Text = clsIS.GetServoName(activeServoMarker)
+                            Case 1 : txtServo1Name.Text = clsIS.GetServoName(activeServoMarker)
+                            Case 2 : txtServo2Name.Text = clsIS.GetServoName(activeServoMarker)
+                            Case 3 : txtServo3Name.Text = clsIS.GetServoName(activeServoMarker)
+                            Case 4 : txtServo4Name.Text = clsIS.GetServoName(activeServoMarker)
+                            Case 5 : txtServo5Name.Text = clsIS.GetServoName(activeServoMarker)
+                            Case 6 : txtServo6Name.Text = clsIS.GetServoName(activeServoMarker)
+                            Case 7 : txtServo7Name.Text = clsIS.GetServoName(activeServoMarker)
                         End Select
                     Next
                     ' Refresh repaints at once. While this method runs on the UI thread, the form
@@ -115,91 +114,91 @@ Partial Public Class frmMain
                             Select Case activeServoMarker
                                 Case 0
                                     Select Case k
-                                        Case 0 : txtServo0Pos0Name.Text = GetServoPositionName(activeServoMarker, k)
-                                        Case 1 : txtServo0Pos1Name.Text = GetServoPositionName(activeServoMarker, k)
-                                        Case 2 : txtServo0Pos2Name.Text = GetServoPositionName(activeServoMarker, k)
-                                        Case 3 : txtServo0Pos3Name.Text = GetServoPositionName(activeServoMarker, k)
-                                        Case 4 : txtServo0Pos4Name.Text = GetServoPositionName(activeServoMarker, k)
-                                        Case 5 : txtServo0Pos5Name.Text = GetServoPositionName(activeServoMarker, k)
-                                        Case 6 : txtServo0Pos6Name.Text = GetServoPositionName(activeServoMarker, k)
-                                        Case 7 : txtServo0Pos7Name.Text = GetServoPositionName(activeServoMarker, k)
+                                        Case 0 : txtServo0Pos0Name.Text = clsIS.GetServoPositionName(activeServoMarker, k)
+                                        Case 1 : txtServo0Pos1Name.Text = clsIS.GetServoPositionName(activeServoMarker, k)
+                                        Case 2 : txtServo0Pos2Name.Text = clsIS.GetServoPositionName(activeServoMarker, k)
+                                        Case 3 : txtServo0Pos3Name.Text = clsIS.GetServoPositionName(activeServoMarker, k)
+                                        Case 4 : txtServo0Pos4Name.Text = clsIS.GetServoPositionName(activeServoMarker, k)
+                                        Case 5 : txtServo0Pos5Name.Text = clsIS.GetServoPositionName(activeServoMarker, k)
+                                        Case 6 : txtServo0Pos6Name.Text = clsIS.GetServoPositionName(activeServoMarker, k)
+                                        Case 7 : txtServo0Pos7Name.Text = clsIS.GetServoPositionName(activeServoMarker, k)
                                     End Select
                                 Case 1
                                     Select Case k
-                                        Case 0 : txtServo1Pos0Name.Text = GetServoPositionName(activeServoMarker, k)
-                                        Case 1 : txtServo1Pos1Name.Text = GetServoPositionName(activeServoMarker, k)
-                                        Case 2 : txtServo1Pos2Name.Text = GetServoPositionName(activeServoMarker, k)
-                                        Case 3 : txtServo1Pos3Name.Text = GetServoPositionName(activeServoMarker, k)
-                                        Case 4 : txtServo1Pos4Name.Text = GetServoPositionName(activeServoMarker, k)
-                                        Case 5 : txtServo1Pos5Name.Text = GetServoPositionName(activeServoMarker, k)
-                                        Case 6 : txtServo1Pos6Name.Text = GetServoPositionName(activeServoMarker, k)
-                                        Case 7 : txtServo1Pos7Name.Text = GetServoPositionName(activeServoMarker, k)
+                                        Case 0 : txtServo1Pos0Name.Text = clsIS.GetServoPositionName(activeServoMarker, k)
+                                        Case 1 : txtServo1Pos1Name.Text = clsIS.GetServoPositionName(activeServoMarker, k)
+                                        Case 2 : txtServo1Pos2Name.Text = clsIS.GetServoPositionName(activeServoMarker, k)
+                                        Case 3 : txtServo1Pos3Name.Text = clsIS.GetServoPositionName(activeServoMarker, k)
+                                        Case 4 : txtServo1Pos4Name.Text = clsIS.GetServoPositionName(activeServoMarker, k)
+                                        Case 5 : txtServo1Pos5Name.Text = clsIS.GetServoPositionName(activeServoMarker, k)
+                                        Case 6 : txtServo1Pos6Name.Text = clsIS.GetServoPositionName(activeServoMarker, k)
+                                        Case 7 : txtServo1Pos7Name.Text = clsIS.GetServoPositionName(activeServoMarker, k)
                                     End Select
                                 Case 2
                                     Select Case k
-                                        Case 0 : txtServo2Pos0Name.Text = GetServoPositionName(activeServoMarker, k)
-                                        Case 1 : txtServo2Pos1Name.Text = GetServoPositionName(activeServoMarker, k)
-                                        Case 2 : txtServo2Pos2Name.Text = GetServoPositionName(activeServoMarker, k)
-                                        Case 3 : txtServo2Pos3Name.Text = GetServoPositionName(activeServoMarker, k)
-                                        Case 4 : txtServo2Pos4Name.Text = GetServoPositionName(activeServoMarker, k)
-                                        Case 5 : txtServo2Pos5Name.Text = GetServoPositionName(activeServoMarker, k)
-                                        Case 6 : txtServo2Pos6Name.Text = GetServoPositionName(activeServoMarker, k)
-                                        Case 7 : txtServo2Pos7Name.Text = GetServoPositionName(activeServoMarker, k)
+                                        Case 0 : txtServo2Pos0Name.Text = clsIS.GetServoPositionName(activeServoMarker, k)
+                                        Case 1 : txtServo2Pos1Name.Text = clsIS.GetServoPositionName(activeServoMarker, k)
+                                        Case 2 : txtServo2Pos2Name.Text = clsIS.GetServoPositionName(activeServoMarker, k)
+                                        Case 3 : txtServo2Pos3Name.Text = clsIS.GetServoPositionName(activeServoMarker, k)
+                                        Case 4 : txtServo2Pos4Name.Text = clsIS.GetServoPositionName(activeServoMarker, k)
+                                        Case 5 : txtServo2Pos5Name.Text = clsIS.GetServoPositionName(activeServoMarker, k)
+                                        Case 6 : txtServo2Pos6Name.Text = clsIS.GetServoPositionName(activeServoMarker, k)
+                                        Case 7 : txtServo2Pos7Name.Text = clsIS.GetServoPositionName(activeServoMarker, k)
                                     End Select
                                 Case 3
                                     Select Case k
-                                        Case 0 : txtServo3Pos0Name.Text = GetServoPositionName(activeServoMarker, k)
-                                        Case 1 : txtServo3Pos1Name.Text = GetServoPositionName(activeServoMarker, k)
-                                        Case 2 : txtServo3Pos2Name.Text = GetServoPositionName(activeServoMarker, k)
-                                        Case 3 : txtServo3Pos3Name.Text = GetServoPositionName(activeServoMarker, k)
-                                        Case 4 : txtServo3Pos4Name.Text = GetServoPositionName(activeServoMarker, k)
-                                        Case 5 : txtServo3Pos5Name.Text = GetServoPositionName(activeServoMarker, k)
-                                        Case 6 : txtServo3Pos6Name.Text = GetServoPositionName(activeServoMarker, k)
-                                        Case 7 : txtServo3Pos7Name.Text = GetServoPositionName(activeServoMarker, k)
+                                        Case 0 : txtServo3Pos0Name.Text = clsIS.GetServoPositionName(activeServoMarker, k)
+                                        Case 1 : txtServo3Pos1Name.Text = clsIS.GetServoPositionName(activeServoMarker, k)
+                                        Case 2 : txtServo3Pos2Name.Text = clsIS.GetServoPositionName(activeServoMarker, k)
+                                        Case 3 : txtServo3Pos3Name.Text = clsIS.GetServoPositionName(activeServoMarker, k)
+                                        Case 4 : txtServo3Pos4Name.Text = clsIS.GetServoPositionName(activeServoMarker, k)
+                                        Case 5 : txtServo3Pos5Name.Text = clsIS.GetServoPositionName(activeServoMarker, k)
+                                        Case 6 : txtServo3Pos6Name.Text = clsIS.GetServoPositionName(activeServoMarker, k)
+                                        Case 7 : txtServo3Pos7Name.Text = clsIS.GetServoPositionName(activeServoMarker, k)
                                     End Select
                                 Case 4
                                     Select Case k
-                                        Case 0 : txtServo4Pos0Name.Text = GetServoPositionName(activeServoMarker, k)
-                                        Case 1 : txtServo4Pos1Name.Text = GetServoPositionName(activeServoMarker, k)
-                                        Case 2 : txtServo4Pos2Name.Text = GetServoPositionName(activeServoMarker, k)
-                                        Case 3 : txtServo4Pos3Name.Text = GetServoPositionName(activeServoMarker, k)
-                                        Case 4 : txtServo4Pos4Name.Text = GetServoPositionName(activeServoMarker, k)
-                                        Case 5 : txtServo4Pos5Name.Text = GetServoPositionName(activeServoMarker, k)
-                                        Case 6 : txtServo4Pos6Name.Text = GetServoPositionName(activeServoMarker, k)
-                                        Case 7 : txtServo4Pos7Name.Text = GetServoPositionName(activeServoMarker, k)
+                                        Case 0 : txtServo4Pos0Name.Text = clsIS.GetServoPositionName(activeServoMarker, k)
+                                        Case 1 : txtServo4Pos1Name.Text = clsIS.GetServoPositionName(activeServoMarker, k)
+                                        Case 2 : txtServo4Pos2Name.Text = clsIS.GetServoPositionName(activeServoMarker, k)
+                                        Case 3 : txtServo4Pos3Name.Text = clsIS.GetServoPositionName(activeServoMarker, k)
+                                        Case 4 : txtServo4Pos4Name.Text = clsIS.GetServoPositionName(activeServoMarker, k)
+                                        Case 5 : txtServo4Pos5Name.Text = clsIS.GetServoPositionName(activeServoMarker, k)
+                                        Case 6 : txtServo4Pos6Name.Text = clsIS.GetServoPositionName(activeServoMarker, k)
+                                        Case 7 : txtServo4Pos7Name.Text = clsIS.GetServoPositionName(activeServoMarker, k)
                                     End Select
                                 Case 5
                                     Select Case k
-                                        Case 0 : txtServo5Pos0Name.Text = GetServoPositionName(activeServoMarker, k)
-                                        Case 1 : txtServo5Pos1Name.Text = GetServoPositionName(activeServoMarker, k)
-                                        Case 2 : txtServo5Pos2Name.Text = GetServoPositionName(activeServoMarker, k)
-                                        Case 3 : txtServo5Pos3Name.Text = GetServoPositionName(activeServoMarker, k)
-                                        Case 4 : txtServo5Pos4Name.Text = GetServoPositionName(activeServoMarker, k)
-                                        Case 5 : txtServo5Pos5Name.Text = GetServoPositionName(activeServoMarker, k)
-                                        Case 6 : txtServo5Pos6Name.Text = GetServoPositionName(activeServoMarker, k)
-                                        Case 7 : txtServo5Pos7Name.Text = GetServoPositionName(activeServoMarker, k)
+                                        Case 0 : txtServo5Pos0Name.Text = clsIS.GetServoPositionName(activeServoMarker, k)
+                                        Case 1 : txtServo5Pos1Name.Text = clsIS.GetServoPositionName(activeServoMarker, k)
+                                        Case 2 : txtServo5Pos2Name.Text = clsIS.GetServoPositionName(activeServoMarker, k)
+                                        Case 3 : txtServo5Pos3Name.Text = clsIS.GetServoPositionName(activeServoMarker, k)
+                                        Case 4 : txtServo5Pos4Name.Text = clsIS.GetServoPositionName(activeServoMarker, k)
+                                        Case 5 : txtServo5Pos5Name.Text = clsIS.GetServoPositionName(activeServoMarker, k)
+                                        Case 6 : txtServo5Pos6Name.Text = clsIS.GetServoPositionName(activeServoMarker, k)
+                                        Case 7 : txtServo5Pos7Name.Text = clsIS.GetServoPositionName(activeServoMarker, k)
                                     End Select
                                 Case 6
                                     Select Case k
-                                        Case 0 : txtServo6Pos0Name.Text = GetServoPositionName(activeServoMarker, k)
-                                        Case 1 : txtServo6Pos1Name.Text = GetServoPositionName(activeServoMarker, k)
-                                        Case 2 : txtServo6Pos2Name.Text = GetServoPositionName(activeServoMarker, k)
-                                        Case 3 : txtServo6Pos3Name.Text = GetServoPositionName(activeServoMarker, k)
-                                        Case 4 : txtServo6Pos4Name.Text = GetServoPositionName(activeServoMarker, k)
-                                        Case 5 : txtServo6Pos5Name.Text = GetServoPositionName(activeServoMarker, k)
-                                        Case 6 : txtServo6Pos6Name.Text = GetServoPositionName(activeServoMarker, k)
-                                        Case 7 : txtServo6Pos7Name.Text = GetServoPositionName(activeServoMarker, k)
+                                        Case 0 : txtServo6Pos0Name.Text = clsIS.GetServoPositionName(activeServoMarker, k)
+                                        Case 1 : txtServo6Pos1Name.Text = clsIS.GetServoPositionName(activeServoMarker, k)
+                                        Case 2 : txtServo6Pos2Name.Text = clsIS.GetServoPositionName(activeServoMarker, k)
+                                        Case 3 : txtServo6Pos3Name.Text = clsIS.GetServoPositionName(activeServoMarker, k)
+                                        Case 4 : txtServo6Pos4Name.Text = clsIS.GetServoPositionName(activeServoMarker, k)
+                                        Case 5 : txtServo6Pos5Name.Text = clsIS.GetServoPositionName(activeServoMarker, k)
+                                        Case 6 : txtServo6Pos6Name.Text = clsIS.GetServoPositionName(activeServoMarker, k)
+                                        Case 7 : txtServo6Pos7Name.Text = clsIS.GetServoPositionName(activeServoMarker, k)
                                     End Select
                                 Case 7
                                     Select Case k
-                                        Case 0 : txtServo7Pos0Name.Text = GetServoPositionName(activeServoMarker, k)
-                                        Case 1 : txtServo7Pos1Name.Text = GetServoPositionName(activeServoMarker, k)
-                                        Case 2 : txtServo7Pos2Name.Text = GetServoPositionName(activeServoMarker, k)
-                                        Case 3 : txtServo7Pos3Name.Text = GetServoPositionName(activeServoMarker, k)
-                                        Case 4 : txtServo7Pos4Name.Text = GetServoPositionName(activeServoMarker, k)
-                                        Case 5 : txtServo7Pos5Name.Text = GetServoPositionName(activeServoMarker, k)
-                                        Case 6 : txtServo7Pos6Name.Text = GetServoPositionName(activeServoMarker, k)
-                                        Case 7 : txtServo7Pos7Name.Text = GetServoPositionName(activeServoMarker, k)
+                                        Case 0 : txtServo7Pos0Name.Text = clsIS.GetServoPositionName(activeServoMarker, k)
+                                        Case 1 : txtServo7Pos1Name.Text = clsIS.GetServoPositionName(activeServoMarker, k)
+                                        Case 2 : txtServo7Pos2Name.Text = clsIS.GetServoPositionName(activeServoMarker, k)
+                                        Case 3 : txtServo7Pos3Name.Text = clsIS.GetServoPositionName(activeServoMarker, k)
+                                        Case 4 : txtServo7Pos4Name.Text = clsIS.GetServoPositionName(activeServoMarker, k)
+                                        Case 5 : txtServo7Pos5Name.Text = clsIS.GetServoPositionName(activeServoMarker, k)
+                                        Case 6 : txtServo7Pos6Name.Text = clsIS.GetServoPositionName(activeServoMarker, k)
+                                        Case 7 : txtServo7Pos7Name.Text = clsIS.GetServoPositionName(activeServoMarker, k)
                                     End Select
                             End Select
                         Next
@@ -211,16 +210,16 @@ Partial Public Class frmMain
                     ' again so that servo 0's values are the last ones loaded.
                     rboServo0.Checked = True
                     activeServoMarker = 0
-                    Call GetServoPositionDutyCycle(activeServoMarker)
-                    Call GetServoDutyChangeRate(activeServoMarker)
+                    Call clsIS.GetServoPositionDutyCycle(activeServoMarker)
+                    Call clsIS.GetServoDutyChangeRate(activeServoMarker)
                     ' Reached only after every connect step passed and all servo data was read.
                     ConfigureUI()
                 Case 0
                     ' The close runs first and is then logged, so the FT_Status checked here is
                     ' the close call's result.
-                    Close_USB_Device()
+                    clsIS.Close_USB_Device()
                     UpdateStatusListBox(0, "Disconnect")
-                    If FT_Status = 0 Then
+                    If clsIS.FT_Status = 0 Then
                         UpdateStatusListBox(1, "PASS")
                         btnDeviceConnection.ButtonText = "Connect"
                         ChangeButtonColor("OFF", btnDeviceConnection)
@@ -279,7 +278,7 @@ Partial Public Class frmMain
             ' Only an empty box is refused. Text made only of spaces has a length above 0 and is
             ' sent as it is.
             If strSend.Length > 0 Then
-                SendISIS(strSend, True, String.Empty, 0, 0)
+                clsIS.SendISIS(strSend, True, String.Empty, 0, 0)
             Else
                 ' This is logged with mode 0 only, so the line never gets a PASS or FAIL.
                 UpdateStatusListBox(0, "cannot send null command")
