@@ -170,12 +170,7 @@ Public Class FTDIUSBDevice
                 Next
                 Return String.Join(" ", dutyCycles) & " OK"
             Case "Ac"
-                If hasServo AndAlso words.Length = 3 AndAlso ParseNumber(words(2), number) Then
-                    dutyChangeRates(servo) = number
-                ElseIf Not (hasServo AndAlso words.Length = 2) Then
-                    Return "ERR"
-                End If
-                Return Formatted(dutyChangeRates(servo)) & " OK"
+                Return SetOrReply(dutyChangeRates, hasServo, servo, words)
             Case "Sb"
                 If words.Length = 3 AndAlso (hasPosition OrElse (hasServo AndAlso words(2) = "-1")) Then
                     activePositions(servo) = If(hasPosition, position, -1)
@@ -183,12 +178,7 @@ Public Class FTDIUSBDevice
                     Return Formatted(activeDutyCycles(servo)) & " OK"
                 End If
             Case "Sr"
-                If hasServo AndAlso words.Length = 3 AndAlso ParseNumber(words(2), number) Then
-                    activeDutyCycles(servo) = number
-                ElseIf Not (hasServo AndAlso words.Length = 2) Then
-                    Return "ERR"
-                End If
-                Return Formatted(activeDutyCycles(servo)) & " OK"
+                Return SetOrReply(activeDutyCycles, hasServo, servo, words)
             Case "Sp"
                 If hasServo AndAlso words.Length = 2 Then
                     outputsOn(servo) = True
@@ -196,6 +186,17 @@ Public Class FTDIUSBDevice
                 End If
         End Select
         Return "ERR"
+    End Function
+
+    ''' <summary>Sets the servo's value from the command's third word, where it has one, and replies the value.</summary>
+    Private Shared Function SetOrReply(ByVal values() As Double, ByVal hasServo As Boolean, ByVal servo As Integer, ByVal words() As String) As String
+        Dim number As Double
+        If hasServo AndAlso words.Length = 3 AndAlso ParseNumber(words(2), number) Then
+            values(servo) = number
+        ElseIf Not (hasServo AndAlso words.Length = 2) Then
+            Return "ERR"
+        End If
+        Return Formatted(values(servo)) & " OK"
     End Function
 
     ''' <summary>What follows the command's first count - 1 words, cut to the name length.</summary>
