@@ -20,13 +20,15 @@ Partial Public Class frmMain
                 Case 1
                     ' Item 0 opens the device whose description equals the item's text. Items 1 to
                     ' 8 open device indexes 0 to 7, so item 3 opens index 2. Any other index,
-                    ' including -1 when nothing is selected, opens nothing. The check below then
-                    ' reads whatever FT_Status the previous device call left.
+                    ' including -1 when nothing is selected, opens nothing and sets FT_Status to
+                    ' 2 (device not found), so the check below fails.
                     Select Case cboConnectionMethod.SelectedIndex
                         Case 0
                             clsIS.Open_USB_Device_By_Description(cboConnectionMethod.SelectedItem)
                         Case 1 To 8
                             clsIS.Open_USB_Device_By_Index(cboConnectionMethod.SelectedIndex - 1)
+                        Case Else
+                            clsIS.FT_Status = 2
                     End Select
                     ' The step line must be added before its result. Mode 1 rewrites the last
                     ' line, which mode 0 has just added and selected.

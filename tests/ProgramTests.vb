@@ -66,6 +66,14 @@ Public Class ProgramTests
         Assert.Equal(Passed("Disconnect"), program.Status().Last())
         Assert.Equal("Connect", program.Ui(Function(f) f.btnDeviceConnection.ButtonText))
         Assert.False(program.Ui(Function(f) f.tmrRepeatInterval.Enabled))
+
+        ' With no method selected, the close that passed must not make the connect pass.
+        program.Ui(Sub(f)
+                       f.cboConnectionMethod.SelectedIndex = -1
+                       RunningProgram.Click(f.btnDeviceConnection)
+                   End Sub)
+        Assert.Equal("Connect".PadRight(50, "."c) & "FAIL", program.Status().Last())
+        Assert.Equal("Connect", program.Ui(Function(f) f.btnDeviceConnection.ButtonText))
     End Sub
 
     <Fact>
