@@ -37,7 +37,7 @@ Partial Public Class frmMain
     ''' "Disconnect" reach ConnectUSB, with 1 to connect and 0 to disconnect. Any other caption
     ''' matches no case, and the click then does nothing but the focus call.
     ''' </summary>
-    Private Sub btnDeviceConnection_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDeviceConnection.Click
+    Private Sub btnDeviceConnection_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDeviceConnection.Click
         Try
             Select Case btnDeviceConnection.ButtonText
                 Case "Connect"

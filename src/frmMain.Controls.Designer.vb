@@ -42,7 +42,7 @@ Partial Class frmMain
     Friend WithEvents lblServo1 As dragonGL.dragonGL
     Friend WithEvents lblServo0 As dragonGL.dragonGL
     Friend WithEvents txtServo0DutyCycle0 As System.Windows.Forms.TextBox
-    Friend WithEvents grpServo2 As System.Windows.Forms.GroupBox
+    Friend WithEvents grpServoPositionMode As System.Windows.Forms.GroupBox
     Friend WithEvents rboServoStorePosition As System.Windows.Forms.RadioButton
     Friend WithEvents rboServoRecallPosition As System.Windows.Forms.RadioButton
     Friend WithEvents txtRepeatLast As System.Windows.Forms.TextBox

@@ -204,7 +204,7 @@ Partial Class frmMain
         Me.lblServo1 = New dragonGL.dragonGL
         Me.lblServo0 = New dragonGL.dragonGL
         Me.txtServo0DutyCycle0 = New System.Windows.Forms.TextBox
-        Me.grpServo2 = New System.Windows.Forms.GroupBox
+        Me.grpServoPositionMode = New System.Windows.Forms.GroupBox
         Me.rboServoStorePosition = New System.Windows.Forms.RadioButton
         Me.rboServoRecallPosition = New System.Windows.Forms.RadioButton
         Me.txtRepeatLast = New System.Windows.Forms.TextBox
@@ -226,7 +226,7 @@ Partial Class frmMain
         Me.tmrRepeatInterval = New System.Windows.Forms.Timer(Me.components)
         Me.grpServoControl.SuspendLayout()
         Me.grpServoSelect.SuspendLayout()
-        Me.grpServo2.SuspendLayout()
+        Me.grpServoPositionMode.SuspendLayout()
         CType(Me.numRepeatInterval, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
@@ -419,7 +419,7 @@ Partial Class frmMain
         Me.grpServoControl.Controls.Add(Me.lblServo1)
         Me.grpServoControl.Controls.Add(Me.lblServo0)
         Me.grpServoControl.Controls.Add(Me.txtServo0DutyCycle0)
-        Me.grpServoControl.Controls.Add(Me.grpServo2)
+        Me.grpServoControl.Controls.Add(Me.grpServoPositionMode)
         Me.grpServoControl.Location = New System.Drawing.Point(4, 203)
         Me.grpServoControl.Name = "grpServoControl"
         Me.grpServoControl.Size = New System.Drawing.Size(909, 500)
@@ -2447,15 +2447,15 @@ Partial Class frmMain
         Me.txtServo0DutyCycle0.Text = "0.000"
         Me.txtServo0DutyCycle0.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
-        'grpServo2
+        'grpServoPositionMode
         '
-        Me.grpServo2.Controls.Add(Me.rboServoStorePosition)
-        Me.grpServo2.Controls.Add(Me.rboServoRecallPosition)
-        Me.grpServo2.Location = New System.Drawing.Point(5, 416)
-        Me.grpServo2.Name = "grpServo2"
-        Me.grpServo2.Size = New System.Drawing.Size(114, 28)
-        Me.grpServo2.TabIndex = 602
-        Me.grpServo2.TabStop = False
+        Me.grpServoPositionMode.Controls.Add(Me.rboServoStorePosition)
+        Me.grpServoPositionMode.Controls.Add(Me.rboServoRecallPosition)
+        Me.grpServoPositionMode.Location = New System.Drawing.Point(5, 416)
+        Me.grpServoPositionMode.Name = "grpServoPositionMode"
+        Me.grpServoPositionMode.Size = New System.Drawing.Size(114, 28)
+        Me.grpServoPositionMode.TabIndex = 602
+        Me.grpServoPositionMode.TabStop = False
         '
         'rboServoStorePosition
         '
@@ -2680,8 +2680,8 @@ Partial Class frmMain
         Me.grpServoControl.PerformLayout()
         Me.grpServoSelect.ResumeLayout(False)
         Me.grpServoSelect.PerformLayout()
-        Me.grpServo2.ResumeLayout(False)
-        Me.grpServo2.PerformLayout()
+        Me.grpServoPositionMode.ResumeLayout(False)
+        Me.grpServoPositionMode.PerformLayout()
         CType(Me.numRepeatInterval, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
         Me.PerformLayout()

@@ -391,15 +391,15 @@ Partial Public Class frmMain
       If blnReady = True Then
 
         If rboServoRecallPosition.Checked = True Then
-          btnServoPosition0.ButtonText = btnString0
-          btnServoPosition1.ButtonText = btnString0
-          btnServoPosition2.ButtonText = btnString0
-          btnServoPosition3.ButtonText = btnString0
-          btnServoPosition4.ButtonText = btnString0
-          btnServoPosition5.ButtonText = btnString0
-          btnServoPosition6.ButtonText = btnString0
-          btnServoPosition7.ButtonText = btnString0
-          btnServoName.ButtonText = btnString0
+          btnServoPosition0.ButtonText = btnStringRecall
+          btnServoPosition1.ButtonText = btnStringRecall
+          btnServoPosition2.ButtonText = btnStringRecall
+          btnServoPosition3.ButtonText = btnStringRecall
+          btnServoPosition4.ButtonText = btnStringRecall
+          btnServoPosition5.ButtonText = btnStringRecall
+          btnServoPosition6.ButtonText = btnStringRecall
+          btnServoPosition7.ButtonText = btnStringRecall
+          btnServoName.ButtonText = btnStringRecall
         End If
 
       End If
@@ -417,15 +417,15 @@ Partial Public Class frmMain
       If blnReady = True Then
 
         If rboServoStorePosition.Checked = True Then
-          btnServoPosition0.ButtonText = btnString1
-          btnServoPosition1.ButtonText = btnString1
-          btnServoPosition2.ButtonText = btnString1
-          btnServoPosition3.ButtonText = btnString1
-          btnServoPosition4.ButtonText = btnString1
-          btnServoPosition5.ButtonText = btnString1
-          btnServoPosition6.ButtonText = btnString1
-          btnServoPosition7.ButtonText = btnString1
-          btnServoName.ButtonText = btnString1
+          btnServoPosition0.ButtonText = btnStringStore
+          btnServoPosition1.ButtonText = btnStringStore
+          btnServoPosition2.ButtonText = btnStringStore
+          btnServoPosition3.ButtonText = btnStringStore
+          btnServoPosition4.ButtonText = btnStringStore
+          btnServoPosition5.ButtonText = btnStringStore
+          btnServoPosition6.ButtonText = btnStringStore
+          btnServoPosition7.ButtonText = btnStringStore
+          btnServoName.ButtonText = btnStringStore
         End If
 
       End If

@@ -25,8 +25,8 @@ Partial Public Class frmMain
 
     Private buttonGradientColor1 As Color = Color.White
     Private buttonGradientColor2 As Color = Color.LightGray
-    Private btnString0 As String = "Recall"
-    Private btnString1 As String = "Store"
+    Private btnStringRecall As String = "Recall"
+    Private btnStringStore As String = "Store"
 
     Dim repeatCount As Integer = 0
 
