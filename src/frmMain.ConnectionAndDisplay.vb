@@ -309,7 +309,6 @@ Partial Public Class frmMain
                     ' nothing selected, SelectedItem is Nothing and the call ends in the message
                     ' box below.
                     strPadded = lstStatus.SelectedItem.ToString
-                    padChars = lstStatus.SelectedItem.ToString.Length
                     padChars = 50
                     ' Dots pad the step text to 50 characters before the result, so all results
                     ' line up in one column. For example, "Connect" (7 characters) gets 43 dots
